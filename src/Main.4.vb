@@ -1,0 +1,145 @@
+Partial Public Class Main
+    Inherits System.Windows.Forms.Form
+
+    '下部メッセージ
+
+    Public Ver_Info As String = My.Application.Info.Version.ToString
+    Public BlankURL As String = My.Application.Info.DirectoryPath & "\ipat-entry2-blank.htm"
+    ''' <summary>
+    ''' Building the form runs this, so the folder exists from then on.
+    ''' </summary>
+    Public IniFullPAth As String = GetFileSystemPath(Environment.SpecialFolder.LocalApplicationData)
+    Public MainTitle As String = ""
+    'タブコントロールの設定
+    Public maintab_height As Integer = 160
+    Public maintab_width As Integer = 15
+    Public maintab_top As Integer = 100
+    Public maintab_left As Integer = 5
+    Public Msg00_top As Integer = 100
+    Public Msg00_Left As Integer = 300
+
+    Public IPAT_Kbn As String = "JRA"
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    ''' <summary>
+    ''' Returns LocalAppData\CompanyName\ProductName and creates it when absent. The lock keeps
+    ''' concurrent first calls from racing between the check and the create.
+    ''' </summary>
+    Private Shared Function GetFileSystemPath(ByVal folder As Environment.SpecialFolder) As String
+        Dim s As String = String.Format( _
+            "{0}\{1}\{2}", _
+            System.Environment.GetFolderPath(folder), _
+            System.Windows.Forms.Application.CompanyName, _
+            System.Windows.Forms.Application.ProductName)
+        SyncLock GetType(System.Windows.Forms.Application)
+            If Not System.IO.Directory.Exists(s) Then
+                System.IO.Directory.CreateDirectory(s)
+            End If
+        End SyncLock
+        Return s
+    End Function
+
+    ''' <summary>
+    ''' Tries a property first, then a field, public or not. Only members declared on frm's runtime
+    ''' type are searched. Returns Nothing when neither matches.
+    ''' </summary>
+    Public Shared Function FindControlByFieldName(ByVal frm As System.Windows.Forms.Form, ByVal name As String) As Object
+        Dim field As System.Reflection.FieldInfo
+        Dim prop As System.Reflection.PropertyInfo
+        Dim frmType As Type = frm.GetType()
+        prop = frmType.GetProperty(name, System.Reflection.BindingFlags.DeclaredOnly Or System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.Public Or System.Reflection.BindingFlags.NonPublic)
+        If Not prop Is Nothing Then
+            Return prop.GetValue(frm, Nothing)
+        Else
+            field = frmType.GetField(name, System.Reflection.BindingFlags.DeclaredOnly Or System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.Public Or System.Reflection.BindingFlags.NonPublic)
+            If field Is Nothing Then
+                Return Nothing
+            Else
+                Return field.GetValue(frm)
+            End If
+        End If
+    End Function
+
+#Region "Attrs and Controls Default"
+
+    '' ユーザー設定
+    Private Sub UserSetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        frmSettei.Show()
+        Me.Hide()
+
+    End Sub
+
+    Private Sub IPAT_Web1_NewWindow2(ByVal sender As Object, ByVal e As WebBrowserNewWindow2EventArgs)
+        Activate()
+        mainTab.SelectTab("Tab_Tohyo")
+        Debug.Print(DateTime.Now.ToString("yyyy/MM/dd hh:mm:ss") & " IPAT_Web1_NewWindow2")
+        ' The second browser takes the first one's bounds so the redirected page fills the same
+        ' area.
+        IPAT_Web2.Top = IPAT_Web1.Top
+        IPAT_Web2.Left = IPAT_Web1.Left
+        IPAT_Web2.Height = IPAT_Web1.Height
+        IPAT_Web2.Width = IPAT_Web1.Width
+        ' Lets pending layout and window messages run before the browser is handed over.
+        System.Windows.Forms.Application.DoEvents()
+        ' Handing back this tab's browser makes the site's pop-up load inside Tab_Tohyo instead of
+        ' a separate window.
+        e.ppDisp = IPAT_Web2.Application
+        ' Registers the second browser so later target-window lookups from the page can find it.
+        IPAT_Web2.RegisterAsBrowser = True
+    End Sub
+
+    Private Sub IPAT_Web2_NewWindow2(ByVal sender As Object, ByVal e As WebBrowserNewWindow2EventArgs)
+        Activate()
+        Debug.Print("--NewWindows2の時")
+        ' Late-bound access on sender, so this file needs Option Strict off.
+        Debug.Print(CStr(sender.url.absoluteuri))
+        Dim dt As DateTime
+        ' Pop-ups from these pages are not redirected and open the default way, outside the tabs.
+        ' The first match does nothing, so it ends like the others.
+        If sender.url.absoluteuri = "https://www.ipat.jra.go.jp/pw_060_i.cgi" Then
+        ElseIf sender.url.absoluteuri = "https://www.ipat.jra.go.jp/pw_830_i.cgi" Then
+            Exit Sub
+        ElseIf sender.url.absoluteuri = "https://www.ipat.jra.go.jp/pw_520_i.cgi" Then
+            Exit Sub
+        ElseIf sender.url.absoluteuri = "https://n.ipat.jra.go.jp/pw_060_i.cgi" Then
+            Exit Sub
+        ElseIf sender.url.absoluteuri = "https://n.ipat.jra.go.jp/pw_830_i.cgi" Then
+            Exit Sub
+        ElseIf sender.url.absoluteuri = "https://n.ipat.jra.go.jp/pw_520_i.cgi" Then
+            Exit Sub
+        Else
+            mainTab.SelectTab("Tab_Info")
+            dt = DateTime.Now
+            Debug.Print(dt.ToString("yyyy/MM/dd hh:mm:ss") & " IPAT_Web2_NewWindow2")
+            IPAT_Web3.Top = IPAT_Web2.Top
+            IPAT_Web3.Left = IPAT_Web2.Left
+            IPAT_Web3.Height = IPAT_Web2.Height
+            IPAT_Web3.Width = IPAT_Web2.Width
+            System.Windows.Forms.Application.DoEvents()
+            e.ppDisp = IPAT_Web3.Application
+            IPAT_Web3.RegisterAsBrowser = True
+        End If
+    End Sub
+
+    Private Sub LoginToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        FooterMSG.Text = "ログインします。"
+        ' Repaint now, because the login call blocks the UI thread until it returns.
+        Me.Refresh()
+        Dim il = New ipat_login
+        If il.IPAT_Login Then
+
+            FooterMSG.Text = "**ログイン完了**"
+            Me.Refresh()
+        End If
+    End Sub
+
+    Private Sub 投票ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim rt = New ipat_rtn_tohyo
+        rt.TohyoGamen_Auto()
+
+    End Sub
+#End Region
+End Class
