@@ -63,6 +63,19 @@ Partial Public Class Main
         End If
     End Function
 
+    ''' <summary>
+    ''' Waits sec seconds while the message loop keeps running, so the browser panes go on loading.
+    ''' WaitSec(0) only lets pending messages run.
+    ''' </summary>
+    Public Sub WaitSec(ByVal sec As Integer)
+        Dim limit As DateTime = DateAdd(DateInterval.Second, sec, Now)
+        Do
+            System.Windows.Forms.Application.DoEvents()
+            If Now >= limit Then Exit Do
+            System.Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
 #Region "Attrs and Controls Default"
 
     '' ユーザー設定
