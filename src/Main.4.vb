@@ -78,14 +78,92 @@ Partial Public Class Main
 
 #Region "Attrs and Controls Default"
 
+    Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        'コントロールを配列に追加（添字 i は user_*i の口座）
+        ReDim tbl_User_id_name(4), tbl_User_id(4), tbl_User_pw(4), tbl_User_Kno(4), tbl_User_Ansho(4)
+        For i As Integer = 0 To 4
+            tbl_User_id_name(i) = FindControlByFieldName(Me, "user_id_name" & i)
+            tbl_User_id(i) = FindControlByFieldName(Me, "user_id" & i)
+            tbl_User_pw(i) = FindControlByFieldName(Me, "user_pw" & i)
+            tbl_User_Kno(i) = FindControlByFieldName(Me, "user_kno" & i)
+            tbl_User_Ansho(i) = FindControlByFieldName(Me, "user_ansho" & i)
+        Next
+
+        '出馬表の各列を配列に追加（添字 i は 01～18 行目、無い項目は空のまま）
+        ReDim N_Waku(18), N_Umaban(18), N_Umaname(18), N_Kisyu(18), N_Jiku(18)
+        ReDim N_Tan_odds(18), N_Tan_kin(18), N_Tan_Harai(18), N_Fuku_odds(18), N_Fuku_kin(18), N_Fuku_Harai(18)
+        ReDim N_Waku_odds(18), N_Waku_kin(18), N_Waku_Harai(18), N_Wide_odds(18), N_Wide_kin(18), N_Wide_Harai(18)
+        ReDim N_Umaren_odds(18), N_Umaren_kin(18), N_Umaren_Harai(18), N_Umatan1_odds(18), N_Umatan1_kin(18), N_Umatan1_Harai(18)
+        ReDim N_Umatan2_odds(18), N_Umatan2_kin(18), N_Umatan2_Harai(18)
+        For i As Integer = 1 To 18
+            Dim no As String = i.ToString("00")
+            N_Waku(i) = FindControlByFieldName(Me, "N_waku" & no)
+            N_Umaban(i) = FindControlByFieldName(Me, "N_umaban" & no)
+            N_Umaname(i) = FindControlByFieldName(Me, "N_uma_name" & no)
+            N_Kisyu(i) = FindControlByFieldName(Me, "N_kisyu" & no)
+            N_Jiku(i) = FindControlByFieldName(Me, "N_jiku" & no)
+            N_Tan_odds(i) = FindControlByFieldName(Me, "N_tan_odds" & no)
+            N_Tan_kin(i) = FindControlByFieldName(Me, "N_tan_kin" & no)
+            N_Tan_Harai(i) = FindControlByFieldName(Me, "N_tan_haitou" & no)
+            N_Fuku_odds(i) = FindControlByFieldName(Me, "N_fuku_odds" & no)
+            N_Fuku_kin(i) = FindControlByFieldName(Me, "N_fuku_kin" & no)
+            N_Fuku_Harai(i) = FindControlByFieldName(Me, "N_fuku_haitou" & no)
+            N_Waku_odds(i) = FindControlByFieldName(Me, "N_waku_odds" & no)
+            N_Waku_kin(i) = FindControlByFieldName(Me, "N_waku_kin" & no)
+            N_Waku_Harai(i) = FindControlByFieldName(Me, "N_waku_haitou" & no)
+            N_Wide_odds(i) = FindControlByFieldName(Me, "N_wide_odds" & no)
+            N_Wide_kin(i) = FindControlByFieldName(Me, "N_wide_kin" & no)
+            N_Wide_Harai(i) = FindControlByFieldName(Me, "N_wide_haitou" & no)
+            N_Umaren_odds(i) = FindControlByFieldName(Me, "N_umaren_odds" & no)
+            N_Umaren_kin(i) = FindControlByFieldName(Me, "N_umaren_kin" & no)
+            N_Umaren_Harai(i) = FindControlByFieldName(Me, "N_umaren_haitou" & no)
+            N_Umatan1_odds(i) = FindControlByFieldName(Me, "N_umatan1_odds" & no)
+            N_Umatan1_kin(i) = FindControlByFieldName(Me, "N_umatan1_kin" & no)
+            N_Umatan1_Harai(i) = FindControlByFieldName(Me, "N_umatan1_haitou" & no)
+            N_Umatan2_odds(i) = FindControlByFieldName(Me, "N_umatan2_odds" & no)
+            N_Umatan2_kin(i) = FindControlByFieldName(Me, "N_umatan2_kin" & no)
+            N_Umatan2_Harai(i) = FindControlByFieldName(Me, "N_umatan2_haitou" & no)
+        Next
+
+        '前回の画面を復元
+        Dim ini As New ini_rtn
+        ini.Load_ini_rtn(Me)
+
+        '前回の位置と大きさ
+        If IsNumeric(frmMain_Top.Text) Then Me.Top = frmMain_Top.Text
+        If IsNumeric(frmMain_Left.Text) Then Me.Left = frmMain_Left.Text
+        If IsNumeric(frmMain_width.Text) Then Me.Width = frmMain_width.Text
+        If IsNumeric(frmMain_Height.Text) Then Me.Height = frmMain_Height.Text
+
+        'タブコントロールの配置
+        mainTab.Left = maintab_left
+        mainTab.Top = maintab_top
+        mainTab.Width = Me.Width - maintab_width
+        mainTab.Height = Me.Height - maintab_height
+
+        MainTitle = Me.Text & " Ver." & Ver_Info
+        Me.Text = MainTitle
+    End Sub
+
+    Private Sub Main_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        '位置と大きさを次回の起動に残す
+        frmMain_Top.Text = Me.Top
+        frmMain_Left.Text = Me.Left
+        frmMain_width.Text = Me.Width
+        frmMain_Height.Text = Me.Height
+
+        Dim ini As New ini_rtn
+        ini.Save_ini_rtn(Me)
+    End Sub
+
     '' ユーザー設定
-    Private Sub UserSetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UserSetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UserSetToolStripMenuItem.Click
         frmSettei.Show()
         Me.Hide()
 
     End Sub
 
-    Private Sub IPAT_Web1_NewWindow2(ByVal sender As Object, ByVal e As WebBrowserNewWindow2EventArgs)
+    Private Sub IPAT_Web1_NewWindow2(ByVal sender As Object, ByVal e As WebBrowserNewWindow2EventArgs) Handles IPAT_Web1.NewWindow2
         Activate()
         mainTab.SelectTab("Tab_Tohyo")
         Debug.Print(DateTime.Now.ToString("yyyy/MM/dd hh:mm:ss") & " IPAT_Web1_NewWindow2")
@@ -104,7 +182,7 @@ Partial Public Class Main
         IPAT_Web2.RegisterAsBrowser = True
     End Sub
 
-    Private Sub IPAT_Web2_NewWindow2(ByVal sender As Object, ByVal e As WebBrowserNewWindow2EventArgs)
+    Private Sub IPAT_Web2_NewWindow2(ByVal sender As Object, ByVal e As WebBrowserNewWindow2EventArgs) Handles IPAT_Web2.NewWindow2
         Activate()
         Debug.Print("--NewWindows2の時")
         ' Late-bound access on sender, so this file needs Option Strict off.
@@ -137,7 +215,7 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub LoginToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LoginToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoginToolStripMenuItem.Click
         FooterMSG.Text = "ログインします。"
         ' Repaint now, because the login call blocks the UI thread until it returns.
         Me.Refresh()
@@ -149,7 +227,7 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub 投票ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 投票ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 投票ToolStripMenuItem.Click
         Dim rt = New ipat_rtn_tohyo
         rt.TohyoGamen_Auto()
 

@@ -91,7 +91,7 @@ Public Class ipat_rtn00
                 Main.FooterMSG.Text = "ログイン画面確認中。" & i & "/" & retry
                 Main.Refresh()
                 Application.DoEvents()
-                Main.mainTab.SelectedIndex = 0
+                Main.mainTab.SelectTab("Tab_Login")
                 Debug.Print("Login002" & i)
                 Try
                     Dim lgtag As String = ""
@@ -163,7 +163,7 @@ Public Class ipat_rtn00
                 Main.FooterMSG.Text = "ＩＮＥＴ番号入力項目確認中。" & i
                 Main.Refresh()
                 Application.DoEvents()
-                Main.mainTab.SelectedIndex = 0
+                Main.mainTab.SelectTab("Tab_Login")
                 Dim hDoc As HtmlDocument = Main.IPAT_Web1.Document
                 Try
                     For Each hTag As HtmlElement In hDoc.GetElementsByTagName("input")
@@ -192,7 +192,7 @@ Public Class ipat_rtn00
             Main.Refresh()
             Do While True
                 Application.DoEvents()
-                Main.mainTab.SelectedIndex = 0
+                Main.mainTab.SelectTab("Tab_Login")
                 Try
                     Dim hDoc As HtmlDocument = Main.IPAT_Web1.Document
                     For Each hTag As HtmlElement In hDoc.GetElementsByTagName("a")
@@ -388,7 +388,7 @@ Public Class ipat_rtn00
 
         Do While True
             Application.DoEvents()
-            Main.mainTab.SelectedIndex = 1
+            Main.mainTab.SelectTab("Tab_Tohyo")
             Main.FooterMSG.Text = btn_Value & " ボタン確認中。" & i
             Main.Refresh()
             Try
@@ -462,7 +462,7 @@ Public Class ipat_rtn00
 
         Do While True
             Application.DoEvents()
-            Main.mainTab.SelectedIndex = 1
+            Main.mainTab.SelectTab("Tab_Tohyo")
             Main.FooterMSG.Text = btn_Value & " ボタン確認中。" & i
             Main.Refresh()
             Try
@@ -517,7 +517,7 @@ Public Class ipat_rtn00
             Main.FooterMSG.Text = btn_Value & " リンク確認中。" & i
             Main.Refresh()
             Application.DoEvents()
-            Main.mainTab.SelectedIndex = 1
+            Main.mainTab.SelectTab("Tab_Tohyo")
             Try
                 Dim hDoc As HtmlDocument = Main.IPAT_Web2.Document
                 For Each hTag As HtmlElement In hDoc.GetElementsByTagName("a")
