@@ -68,7 +68,7 @@ Public Class MenuTests
         Assert.Equal("0", m.User_NO.Text)
         Assert.True(s.Visible)
 
-        msgs = PassMsgBoxes(Sub() s.btn_Cancel.PerformClick())
+        PassMsgBoxes(Sub() s.btn_Cancel.PerformClick())
         Assert.True(m.Visible)
         Assert.Equal("INET番号が設定されていません。", m.FooterMSG.Text)
         m.Close()
