@@ -195,7 +195,6 @@ Public Class ini_rtn
             End If
         Catch ex As Exception
             Debug.Print(ex.Message)
-            End
         Finally
 
         End Try

@@ -36,7 +36,7 @@ Public Class ipat_rtn00
                 '23時以降や［１４分前あたり］は表示できない
                 lcHTML = Main.IPAT_Web1.Document.Body.InnerText
                 ' A closed-hours page ends the wait at once, without using up the 30 seconds.
-                If lcHTML.IndexOf("投票のお申込みを受け付けておりません。") > 1 Then
+                If lcHTML.IndexOf("投票のお申込みを受け付けておりません。") >= 0 Then
                     Debug.Print("受付時間外")
                     login001 = False
                     Exit Function
@@ -48,7 +48,7 @@ Public Class ipat_rtn00
                 login001 = False
                 Main.FooterMSG.Text = "ログイン画面読込タイムオーバー。"
                 Main.Refresh()
-                Exit Do
+                Exit Function
             End If
         Loop
         Main.WaitSec(1)
@@ -120,7 +120,7 @@ Public Class ipat_rtn00
                     End If
                     Dim lcHTML As String
                     lcHTML = Main.IPAT_Web1.Document.Body.InnerText
-                    If lcHTML.IndexOf("投票のお申込みを受け付けておりません。") > 1 Then
+                    If lcHTML.IndexOf("投票のお申込みを受け付けておりません。") >= 0 Then
                         Debug.Print("受付時間外")
                         Main.FooterMSG.Text = "投票受付時間外です。"
                         Main.Refresh()
