@@ -2,7 +2,7 @@ Imports System.Runtime.InteropServices
 
 ''' <summary>
 ''' WebBrowser that also raises the browser's NewWindow2 event, so that a page's pop-up can be
-''' handed to another pane (Main.4.vb) through Application and RegisterAsBrowser.
+''' handed to another pane (Main.vb) through Application and RegisterAsBrowser.
 ''' </summary>
 Public Class ExWebBrowser
     Inherits WebBrowser
