@@ -73,9 +73,9 @@ Public Class ini_rtn
     Public Sub OpenTabControl(ByVal cc As Control)
         Dim cnt As Integer
         For Each c As Control In cc.Controls
-            Dim xx As String
-            xx = c.GetType.ToString
-            If "System.Windows.Forms.TabControl" = xx Then
+            Dim ctlType As String
+            ctlType = c.GetType.ToString
+            If "System.Windows.Forms.TabControl" = ctlType Then
                 With CType(c, TabControl)
                     For cnt = 0 To .TabCount - 1
                         .SelectedIndex = cnt
@@ -94,18 +94,17 @@ Public Class ini_rtn
     ''' match found deeper down.
     ''' </summary>
     Public Function SetAllControls(ByVal top As Control, ByVal WK_Name As String, ByVal WK_Value As String) As Boolean
-        Dim ctls As New ArrayList
         For Each c As Control In top.Controls
             If c.Name = WK_Name Then
-                Dim xx As String
-                xx = c.GetType.ToString()
+                Dim ctlType As String
+                ctlType = c.GetType.ToString()
                 ' Exact type names are compared, so controls of derived types are neither restored
                 ' nor saved.
-                If "System.Windows.Forms.TextBox" = xx Then
+                If "System.Windows.Forms.TextBox" = ctlType Then
                     c.Text = WK_Value
-                ElseIf "System.Windows.Forms.ComboBox" = xx Then
+                ElseIf "System.Windows.Forms.ComboBox" = ctlType Then
                     c.Text = WK_Value
-                ElseIf "System.Windows.Forms.CheckBox" = xx Then
+                ElseIf "System.Windows.Forms.CheckBox" = ctlType Then
                     With CType(c, CheckBox)
                         ' Any value other than "checked", including an empty one, clears the box.
                         If "checked" = WK_Value Then
@@ -114,7 +113,7 @@ Public Class ini_rtn
                             .Checked = False
                         End If
                     End With
-                ElseIf "System.Windows.Forms.RadioButton" = xx Then
+                ElseIf "System.Windows.Forms.RadioButton" = ctlType Then
                     With CType(c, RadioButton)
                         If "checked" = WK_Value Then
                             .Checked = True
@@ -151,16 +150,13 @@ Public Class ini_rtn
     Public Sub WriteIni(ByVal SaveF As System.IO.StreamWriter, ByVal SaveCon As System.Windows.Forms.Control)
         Dim WStr As String
         Dim llen As Integer
-        WStr = ""
         Try
             WStr = SaveCon.Name
-            llen = 30
-
             llen = 30 - Len(SaveCon.Name)
             WStr = WStr & StrDup(llen, ">")
-            Dim xx As String
-            xx = SaveCon.GetType.ToString
-            If "System.Windows.Forms.TextBox" = xx Then
+            Dim ctlType As String
+            ctlType = SaveCon.GetType.ToString
+            If "System.Windows.Forms.TextBox" = ctlType Then
                 With CType(SaveCon, TextBox)
                     ' Multiline text boxes are not saved, because the value has to fit on one line
                     ' of the file.
@@ -169,10 +165,10 @@ Public Class ini_rtn
                         SaveF.WriteLine(WStr)
                     End If
                 End With
-            ElseIf "System.Windows.Forms.ComboBox" = xx Then
+            ElseIf "System.Windows.Forms.ComboBox" = ctlType Then
                 WStr = WStr & SaveCon.Text
                 SaveF.WriteLine(WStr)
-            ElseIf "System.Windows.Forms.CheckBox" = xx Then
+            ElseIf "System.Windows.Forms.CheckBox" = ctlType Then
                 With CType(SaveCon, CheckBox)
                     If .Checked = True Then
                         WStr = WStr & "checked"
@@ -181,7 +177,7 @@ Public Class ini_rtn
                     End If
                     SaveF.WriteLine(WStr)
                 End With
-            ElseIf "System.Windows.Forms.RadioButton" = xx Then
+            ElseIf "System.Windows.Forms.RadioButton" = ctlType Then
                 With CType(SaveCon, RadioButton)
                     If .Checked = True Then
                         WStr = WStr & "checked"

@@ -281,7 +281,7 @@ Public Class ipat_rtn00
             Application.DoEvents()
             Main.mainTab.SelectTab("Tab_Tohyo")
             Dim hDoc As HtmlDocument = Main.IPAT_Web2.Document
-            Dim inetId As String = ""
+            Dim kanyu_no_txt As String = ""
             Dim password_txt As String = ""
             Dim p_arts_txt As String = ""
             Try
@@ -290,7 +290,7 @@ Public Class ipat_rtn00
                     If hTag.Name = "i" Then
                         hTag.InnerText = kanyu_no
                         Application.DoEvents()
-                        inetId = "1"
+                        kanyu_no_txt = "1"
                     End If
                     If hTag.Name = "p" Then
                         hTag.InnerText = password
@@ -305,7 +305,7 @@ Public Class ipat_rtn00
                 Next
                 ' All three fields must be found in the same pass. A page that shows only some of
                 ' them is polled again.
-                If inetId = "1" And password_txt = "1" And p_arts_txt = "1" Then
+                If kanyu_no_txt = "1" And password_txt = "1" And p_arts_txt = "1" Then
                     Exit Do
                 End If
             Catch ex As Exception
@@ -377,7 +377,7 @@ Public Class ipat_rtn00
         Debug.Print("Bottun_Value2Click_web2")
         OshiraseBottun_Value2Click_web2 = False
 
-        Dim kanyusya_tag_value As String = ""
+        Dim tag_value As String = ""
 
         Dim i As Integer = 0
         Dim retry As Integer = 5
@@ -395,12 +395,12 @@ Public Class ipat_rtn00
                 Dim hDoc As HtmlDocument = Main.IPAT_Web2.Document
                 For Each hTag As HtmlElement In hDoc.GetElementsByTagName("input")
                     Application.DoEvents()
-                    kanyusya_tag_value = hTag.GetAttribute("value")
+                    tag_value = hTag.GetAttribute("value")
                     ' Half-width and full-width spaces are both removed, so a value like "O K"
                     ' matches "OK".
-                    kanyusya_tag_value = kanyusya_tag_value.Replace(" ", "")
-                    kanyusya_tag_value = kanyusya_tag_value.Replace("　", "")
-                    If kanyusya_tag_value = btn_Value Then
+                    tag_value = tag_value.Replace(" ", "")
+                    tag_value = tag_value.Replace("　", "")
+                    If tag_value = btn_Value Then
                         hTag.InvokeMember("click")
                         Application.DoEvents()
                         Main.FooterMSG.Text = btn_Value & " ボタンクリック。"
@@ -417,12 +417,12 @@ Public Class ipat_rtn00
                 Dim hDoc As HtmlDocument = Main.IPAT_Web2.Document
                 For Each hTag As HtmlElement In hDoc.GetElementsByTagName("a")
                     Application.DoEvents()
-                    kanyusya_tag_value = hTag.GetAttribute("title")
-                    kanyusya_tag_value = kanyusya_tag_value.Replace(" ", "")
-                    kanyusya_tag_value = kanyusya_tag_value.Replace("　", "")
+                    tag_value = hTag.GetAttribute("title")
+                    tag_value = tag_value.Replace(" ", "")
+                    tag_value = tag_value.Replace("　", "")
                     ' The menu link means the notice screen was skipped. This counts as success so
                     ' the caller does not wait out the retries.
-                    If kanyusya_tag_value = "情報メニュー" Then
+                    If tag_value = "情報メニュー" Then
                         Application.DoEvents()
                         Main.WaitSec(1)
                         OshiraseBottun_Value2Click_web2 = True
@@ -451,7 +451,7 @@ Public Class ipat_rtn00
         Debug.Print("Bottun_Value2Click_web2")
         Bottun_Value2Click_web2 = False
 
-        Dim kanyusya_tag_value As String = ""
+        Dim tag_value As String = ""
 
         Dim i As Integer = 0
         Dim retry As Integer = 5
@@ -469,10 +469,10 @@ Public Class ipat_rtn00
                 Dim hDoc As HtmlDocument = Main.IPAT_Web2.Document
                 For Each hTag As HtmlElement In hDoc.GetElementsByTagName("input")
                     Application.DoEvents()
-                    kanyusya_tag_value = hTag.GetAttribute("value")
-                    kanyusya_tag_value = kanyusya_tag_value.Replace(" ", "")
-                    kanyusya_tag_value = kanyusya_tag_value.Replace("　", "")
-                    If kanyusya_tag_value = btn_Value Then
+                    tag_value = hTag.GetAttribute("value")
+                    tag_value = tag_value.Replace(" ", "")
+                    tag_value = tag_value.Replace("　", "")
+                    If tag_value = btn_Value Then
                         hTag.InvokeMember("click")
                         Application.DoEvents()
                         Main.FooterMSG.Text = btn_Value & " ボタンクリック。"
@@ -506,7 +506,7 @@ Public Class ipat_rtn00
         Main.Refresh()
         ATag_Title2Click_web2 = False
 
-        Dim kanyusya_tag_value As String = ""
+        Dim tag_value As String = ""
 
         Dim i As Integer = 0
         Dim retry As Integer = 10
@@ -522,10 +522,10 @@ Public Class ipat_rtn00
                 Dim hDoc As HtmlDocument = Main.IPAT_Web2.Document
                 For Each hTag As HtmlElement In hDoc.GetElementsByTagName("a")
                     Application.DoEvents()
-                    kanyusya_tag_value = hTag.GetAttribute("title")
-                    kanyusya_tag_value = kanyusya_tag_value.Replace(" ", "")
-                    kanyusya_tag_value = kanyusya_tag_value.Replace("　", "")
-                    If kanyusya_tag_value = btn_Value Then
+                    tag_value = hTag.GetAttribute("title")
+                    tag_value = tag_value.Replace(" ", "")
+                    tag_value = tag_value.Replace("　", "")
+                    If tag_value = btn_Value Then
                         hTag.InvokeMember("click")
                         Application.DoEvents()
                         Main.WaitSec(1)
